@@ -441,6 +441,50 @@ Public Class Form1
     End Function
 
     ''' <summary>
+    ''' This draws a face and keeps it in scaleTypes. A list that begins with "Single:" is shown on
+    ''' Panel2 as the slide PictureBox9 between two blank stators; any other is split at its two
+    ''' "&amp;" into PictureBox1, PictureBox2 and PictureBox3 on Panel1, stacked in that order.
+    ''' </summary>
+    Private Sub changeScales(ByVal value As String)
+        Dim isSingle As Boolean = value.StartsWith("Single:")
+        Dim parts As PictureBox() = {PictureBox1, PictureBox2, PictureBox3, PictureBox9}
+        Dim pieces As PictureBox() = {PictureBox4, PictureBox5, PictureBox6, PictureBox12}
+        Dim i As Integer
+        scaleTypes = value
+        Panel2.Visible = isSingle
+        Panel1.Visible = Not isSingle
+        If isSingle Then
+            drawPart(PictureBox8, "BLANK", 0)
+            drawPart(PictureBox9, value.Substring("Single:".Length), PictureBox8.Bottom)
+            drawPart(PictureBox10, "BLANK", PictureBox9.Bottom)
+        Else
+            Dim names As String() = value.Split("&"c)
+            drawPart(PictureBox1, names(0), 0)
+            drawPart(PictureBox2, names(1), PictureBox1.Bottom)
+            drawPart(PictureBox3, names(2), PictureBox2.Bottom)
+            ' The grip below the rule, where the cursor handlers put it.
+            PictureBox7.Top = PictureBox3.Bottom
+            PictureBox7.Left = PictureBox1.Left + PictureBox4.Left + 1
+        End If
+        ' Each cursor piece lies inside its part, as tall as it, so the drag handlers set its Left
+        ' in the part's coordinates; the pieces keep their Left when the face changes.
+        For i = 0 To parts.Length - 1
+            parts(i).Controls.Add(pieces(i))
+            pieces(i).Top = 0
+            pieces(i).Height = parts(i).Height
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' This gives one part its bitmap, sized to it, at the given Top.
+    ''' </summary>
+    Private Sub drawPart(ByVal part As PictureBox, ByVal value As String, ByVal top As Integer)
+        part.Image = MakeBitmap(value)
+        part.Size = part.Image.Size
+        part.Top = top
+    End Sub
+
+    ''' <summary>
     ''' This unchecks every face, user items included, but leaves the π/√10, S/T, SLT/LL options
     ''' alone, so those persist across face changes. Every face handler calls it before checking its
     ''' own item.
