@@ -462,7 +462,7 @@ Public Class Form1
             drawPart(PictureBox1, names(0), 0)
             drawPart(PictureBox2, names(1), PictureBox1.Bottom)
             drawPart(PictureBox3, names(2), PictureBox2.Bottom)
-            ' The grip below the rule, where the cursor handlers put it.
+            ' The grip lies below the rule, at the Left the cursor handlers give it.
             PictureBox7.Top = PictureBox3.Bottom
             PictureBox7.Left = PictureBox1.Left + PictureBox4.Left + 1
         End If
