@@ -28,8 +28,11 @@ Public Class CircleTests
     <Fact>
     Sub DraggingTheDialTurnsItFromWhereTheLastDragLeftIt()
         Using f = Start()
+            Dim shown As Image = f.PictureBox1.Image
             Drag(f, 450, 350, 350, 450)
             Assert.Equal(90.0, Field(f, "slideTheta"), 6)
+            ' The picture the drag replaced is released at once.
+            Assert.Throws(Of ArgumentException)(Function() shown.Width)
             Drag(f, 350, 450, 250, 350)
             Assert.Equal(180.0, Field(f, "slideTheta"), 6)
             Assert.Equal(0.0, Field(f, "cursorTheta"))

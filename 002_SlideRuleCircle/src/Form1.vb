@@ -31,6 +31,10 @@ Public Class Form1
         g.DrawImage(img1, 0, 0)
         g.DrawImage(img2, 0, 0)
         g.DrawImage(img3, 0, 0)
+        g.Dispose()
+        img1.Dispose()
+        img2.Dispose()
+        img3.Dispose()
 
         PictureBox1.Image = tmpImg
     End Sub
@@ -73,7 +77,9 @@ Public Class Form1
         If (isDrag = True) Then
 
             If (mouseDragPlace <> DragPlace.Other) Then
+                Dim oldImage As Image = PictureBox1.Image
                 PictureBox1.Image = Nothing
+                If (oldImage IsNot Nothing) Then oldImage.Dispose()
             End If
 
             If (mouseDragPlace = DragPlace.ScaleC) Then
@@ -111,6 +117,10 @@ Public Class Form1
                 gNew2.DrawImage(imgBase, 0, 0)
                 gNew2.DrawImage(imgScale, rotY)
                 gNew2.DrawImage(imgCursor, rotY2)
+                gNew2.Dispose()
+                imgScale.Dispose()
+                imgBase.Dispose()
+                imgCursor.Dispose()
 
                 PictureBox1.Image = bmpNew2
 
@@ -124,10 +134,13 @@ Public Class Form1
     Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
         isDrag = False
 
-        ' The final angle becomes the base for the next drag.
+        ' The final angle becomes the base for the next drag; a release at the exact centre has no
+        ' angle, so the base stays as it was.
         If (mouseDragPlace = DragPlace.ScaleC) Then
+            If (Double.IsNaN(slideTheta)) Then slideTheta = oldSlideTheta
             oldSlideTheta = slideTheta
         ElseIf (mouseDragPlace = DragPlace.Cursor) Then
+            If (Double.IsNaN(cursorTheta)) Then cursorTheta = oldCursorTheta
             oldCursorTheta = cursorTheta
         End If
 
