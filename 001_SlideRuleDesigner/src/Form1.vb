@@ -431,11 +431,14 @@ Public Class Form1
 
                 ' The resource name built here must match the embedded name exactly. Any failure
                 ' ends the loop silently, so rows already drawn are kept and the rest stay blank.
-                gra.DrawImage(System.Drawing.Image.FromStream(asm.GetManifestResourceStream("SlideRuleDesigner." & s & ".PNG")), 0, i)
+                Using stream As System.IO.Stream = asm.GetManifestResourceStream("SlideRuleDesigner." & s & ".PNG"), img As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
+                    gra.DrawImage(img, 0, i)
+                End Using
                 i = i + 25
             Next
         Catch
         End Try
+        gra.Dispose()
 
         Return bit
     End Function
@@ -479,7 +482,9 @@ Public Class Form1
     ''' This gives one part its bitmap, sized to it, at the given Top.
     ''' </summary>
     Private Sub drawPart(ByVal part As PictureBox, ByVal value As String, ByVal top As Integer)
+        Dim oldImage As Image = part.Image
         part.Image = MakeBitmap(value)
+        If (oldImage IsNot Nothing) Then oldImage.Dispose()
         part.Size = part.Image.Size
         part.Top = top
     End Sub

@@ -196,7 +196,9 @@ Public Class Scales
             ' The resource name must match an embedded PNG exactly, e.g.
             ' "SlideRuleDesigner.T1Primeup.PNG". If no resource matches, the error is swallowed
             ' and the previous preview image stays.
+            Dim oldImage As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromStream(myAssembly.GetManifestResourceStream("SlideRuleDesigner." + myScaleName + ".PNG"))
+            If (oldImage IsNot Nothing) Then oldImage.Dispose()
         Catch
             ' Do noting.
         End Try
