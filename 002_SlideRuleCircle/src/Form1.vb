@@ -106,9 +106,9 @@ Public Class Form1
                 rotY2(1) = New Point((350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
                 rotY2(2) = New Point((-350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
 
-                Dim imgScale As Object = New Bitmap(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.c.png"))
-                Dim imgBase As Image = imgScale.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.d.gif"))
-                Dim imgCursor As Image = imgScale.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.cursor.gif"))
+                Dim imgScale As Image = New Bitmap(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.c.png"))
+                Dim imgBase As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.d.gif"))
+                Dim imgCursor As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.cursor.gif"))
                 Dim bmpNew2 As New Bitmap(700, 700)
                 Dim gNew2 As Graphics = Graphics.FromImage(bmpNew2)
 
