@@ -24,17 +24,17 @@ Public Class Form1
         Dim tmpImg As New Bitmap(700, 700)
         Dim g As Graphics = Graphics.FromImage(tmpImg)
 
-        Dim img2 As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.c.png"))
-        Dim img1 As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.d.gif"))
-        Dim img3 As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.cursor.gif"))
+        Dim imgScale As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.c.png"))
+        Dim imgBase As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.d.gif"))
+        Dim imgCursor As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.cursor.gif"))
 
-        g.DrawImage(img1, 0, 0)
-        g.DrawImage(img2, 0, 0)
-        g.DrawImage(img3, 0, 0)
+        g.DrawImage(imgBase, 0, 0)
+        g.DrawImage(imgScale, 0, 0)
+        g.DrawImage(imgCursor, 0, 0)
         g.Dispose()
-        img1.Dispose()
-        img2.Dispose()
-        img3.Dispose()
+        imgBase.Dispose()
+        imgScale.Dispose()
+        imgCursor.Dispose()
 
         PictureBox1.Image = tmpImg
     End Sub
@@ -93,36 +93,36 @@ Public Class Form1
 
             ' A press or move at the exact centre makes the angle NaN, and nothing is drawn then.
             If (mouseDragPlace <> DragPlace.Other AndAlso (Not (Double.IsNaN(slideTheta) = True) And Not (Double.IsNaN(cursorTheta) = True))) Then
-                Dim rotY(2) As Point
+                Dim scaleCorners(2) As Point
                 ' These are the upper-left, upper-right and lower-left corners of the 700x700
                 ' image, turned clockwise about (350,350). At 0 degrees they are (0,0), (700,0)
                 ' and (0,700).
-                rotY(0) = New Point((-350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
-                rotY(1) = New Point((350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
-                rotY(2) = New Point((-350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
+                scaleCorners(0) = New Point((-350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
+                scaleCorners(1) = New Point((350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
+                scaleCorners(2) = New Point((-350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) - (350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((slideTheta / 360) * Math.PI * 2)) + (350 * Math.Cos((slideTheta / 360) * Math.PI * 2)) + 350)
 
-                Dim rotY2(2) As Point
-                rotY2(0) = New Point((-350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
-                rotY2(1) = New Point((350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
-                rotY2(2) = New Point((-350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
+                Dim cursorCorners(2) As Point
+                cursorCorners(0) = New Point((-350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
+                cursorCorners(1) = New Point((350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
+                cursorCorners(2) = New Point((-350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) - (350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + 350, (-350 * Math.Sin((cursorTheta / 360) * Math.PI * 2)) + (350 * Math.Cos((cursorTheta / 360) * Math.PI * 2)) + 350)
 
                 Dim imgScale As Image = New Bitmap(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.c.png"))
                 Dim imgBase As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.d.gif"))
                 Dim imgCursor As Image = Image.FromStream(Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("SlideRuleCircle.cursor.gif"))
-                Dim bmpNew2 As New Bitmap(700, 700)
-                Dim gNew2 As Graphics = Graphics.FromImage(bmpNew2)
+                Dim bmpNew As New Bitmap(700, 700)
+                Dim gNew As Graphics = Graphics.FromImage(bmpNew)
 
                 ' The base is drawn first, then the scale, then the cursor, so the hairline stays
                 ' on top.
-                gNew2.DrawImage(imgBase, 0, 0)
-                gNew2.DrawImage(imgScale, rotY)
-                gNew2.DrawImage(imgCursor, rotY2)
-                gNew2.Dispose()
+                gNew.DrawImage(imgBase, 0, 0)
+                gNew.DrawImage(imgScale, scaleCorners)
+                gNew.DrawImage(imgCursor, cursorCorners)
+                gNew.Dispose()
                 imgScale.Dispose()
                 imgBase.Dispose()
                 imgCursor.Dispose()
 
-                PictureBox1.Image = bmpNew2
+                PictureBox1.Image = bmpNew
 
                 Me.Refresh()
             End If
