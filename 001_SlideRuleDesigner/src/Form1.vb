@@ -20,7 +20,7 @@ Public Class Form1
     ''' This writes the codes that Form1_Load reads back at the next start.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim researchMenu As Integer 'Add v4
+        Dim menuCode As Integer 'Add v4
 
         ' With "not save" checked, both user lists are emptied and Researcher and Engineer become
         ' 0, which Load maps to the SI,TI and π defaults. Engineer122 and Learner keep their last
@@ -84,47 +84,47 @@ Public Class Form1
             ' Researcher is stored as a units digit (1 S,T; 2 SI,TI; 3 S',T') plus 10 for the π
             ' cut or 20 for the √10 cut. For example, SI,TI with √10 is saved as 22.
             If MenuResearcherST.Checked Then
-                researchMenu = 1
+                menuCode = 1
             ElseIf MenuResearcherSITI.Checked Then
-                researchMenu = 2
+                menuCode = 2
             Else
-                researchMenu = 3
+                menuCode = 3
             End If
 
             If MenuResearcherPi.Checked Then
-                researchMenu = researchMenu + 10
+                menuCode = menuCode + 10
             Else
-                researchMenu = researchMenu + 20
+                menuCode = menuCode + 20
             End If
-            My.Settings.Researcher = researchMenu
+            My.Settings.Researcher = menuCode
 
             ' Engineer uses the same scheme with only 1 or 2 in the units digit; for example, S,T
             ' with π is 11. Engineer122 and Learner are a plain 1 or 2.
             If MenuEngineerST.Checked Then
-                researchMenu = 1
+                menuCode = 1
             Else
-                researchMenu = 2
+                menuCode = 2
             End If
             If MenuEngineerPi.Checked Then
-                researchMenu = researchMenu + 10
+                menuCode = menuCode + 10
             Else
-                researchMenu = researchMenu + 20
+                menuCode = menuCode + 20
             End If
-            My.Settings.Engineer = researchMenu
+            My.Settings.Engineer = menuCode
 
             If MenuEngineer122_Pi.Checked Then
-                researchMenu = 1
+                menuCode = 1
             Else
-                researchMenu = 2
+                menuCode = 2
             End If
-            My.Settings.Engineer122 = researchMenu
+            My.Settings.Engineer122 = menuCode
 
             If MenuLearnerSLT.Checked Then
-                researchMenu = 1
+                menuCode = 1
             Else
-                researchMenu = 2
+                menuCode = 2
             End If
-            My.Settings.Learner = researchMenu
+            My.Settings.Learner = menuCode
 
             My.Settings.SelectedScale = nowScaleName
         End If
